@@ -89,7 +89,6 @@ Partial Public Class Procedura_guidata
     Dim ra_newAddr As Boolean = True
     Dim offline As Boolean = False
 
-    Friend TabPage10 As New DratefenTabPage
 #End Region
 
 #Region "Costruttore e Init"
