@@ -19,11 +19,11 @@ Partial Public Class Procedura_guidata
             Dim mBaud As String = cmbModbusBaud.Items.Item(cmbModbusBaud.SelectedIndex)
             mBaud = mBaud.Substring(0, mBaud.IndexOf(" "))
             Dim mParity As Parity
-            ' Parity index 0 is None, 1 is Even, and any other index is Odd. The frame is always 8
+            ' Parity index 0 is None, 2 is Even, and any other index is Odd. The frame is always 8
             ' data bits, one stop bit and no handshake.
             If cmbModbusParity.SelectedIndex = 0 Then
                 mParity = Parity.None
-            ElseIf cmbModbusParity.SelectedIndex = 1 Then
+            ElseIf cmbModbusParity.SelectedIndex = 2 Then
                 mParity = Parity.Even
             Else
                 mParity = Parity.Odd
@@ -415,7 +415,7 @@ Partial Public Class Procedura_guidata
             Dim mParity As Parity
             If cmbModbusParity.SelectedIndex = 0 Then
                 mParity = Parity.None
-            ElseIf cmbModbusParity.SelectedIndex = 1 Then
+            ElseIf cmbModbusParity.SelectedIndex = 2 Then
                 mParity = Parity.Even
             Else
                 mParity = Parity.Odd
@@ -451,9 +451,6 @@ Partial Public Class Procedura_guidata
                 nuovaTab()
             End If
 
-            If mCom.Serial_isOpen Then
-                mCom.Serial_Close()
-            End If
             'Leggo stato dei canali
             Dim t As Integer, t1 As Integer
             Dim t2 As Integer, t3 As Integer

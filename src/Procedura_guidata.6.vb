@@ -660,28 +660,28 @@ Partial Public Class Procedura_guidata
         If sender.Equals(ComboBoxTipo1_mV) Then
             If ComboBoxTipo1_mV.SelectedIndex = 0 Then
                 ComboBoxTipo1.SelectedIndex = 0
-            Else
+            ElseIf ComboBoxTipo1.SelectedIndex = 0 Then
                 ComboBoxTipo1.SelectedIndex = 1
             End If
             AbilitaVisualizzazioneValorePredefinito()
         ElseIf sender.Equals(ComboBoxTipo2_mV) Then
             If ComboBoxTipo2_mV.SelectedIndex = 0 Then
                 ComboBoxTipo2.SelectedIndex = 0
-            Else
+            ElseIf ComboBoxTipo2.SelectedIndex = 0 Then
                 ComboBoxTipo2.SelectedIndex = 1
             End If
             AbilitaVisualizzazioneValorePredefinito()
         ElseIf sender.Equals(ComboBoxTipo3_mV) Then
             If ComboBoxTipo3_mV.SelectedIndex = 0 Then
                 ComboBoxTipo3.SelectedIndex = 0
-            Else
+            ElseIf ComboBoxTipo3.SelectedIndex = 0 Then
                 ComboBoxTipo3.SelectedIndex = 1
             End If
             AbilitaVisualizzazioneValorePredefinito()
         ElseIf sender.Equals(ComboBoxTipo4_mV) Then
             If ComboBoxTipo4_mV.SelectedIndex = 0 Then
                 ComboBoxTipo4.SelectedIndex = 0
-            Else
+            ElseIf ComboBoxTipo4.SelectedIndex = 0 Then
                 ComboBoxTipo4.SelectedIndex = 1
             End If
             AbilitaVisualizzazioneValorePredefinito()
@@ -689,7 +689,7 @@ Partial Public Class Procedura_guidata
         ElseIf sender.Equals(ComboBoxTipo5_mV) Then
             If ComboBoxTipo5_mV.SelectedIndex = 0 Then
                 ComboBoxTipo5.SelectedIndex = 0
-            Else
+            ElseIf ComboBoxTipo5.SelectedIndex = 0 Then
                 ComboBoxTipo5.SelectedIndex = 1
             End If
             AbilitaVisualizzazioneValorePredefinito()
@@ -697,7 +697,7 @@ Partial Public Class Procedura_guidata
         ElseIf sender.Equals(ComboBoxTipo6_mV) Then
             If ComboBoxTipo6_mV.SelectedIndex = 0 Then
                 ComboBoxTipo6.SelectedIndex = 0
-            Else
+            ElseIf ComboBoxTipo6.SelectedIndex = 0 Then
                 ComboBoxTipo6.SelectedIndex = 1
             End If
             AbilitaVisualizzazioneValorePredefinito()
@@ -705,7 +705,7 @@ Partial Public Class Procedura_guidata
         ElseIf sender.Equals(ComboBoxTipo7_mV) Then
             If ComboBoxTipo7_mV.SelectedIndex = 0 Then
                 ComboBoxTipo7.SelectedIndex = 0
-            Else
+            ElseIf ComboBoxTipo7.SelectedIndex = 0 Then
                 ComboBoxTipo7.SelectedIndex = 1
             End If
             AbilitaVisualizzazioneValorePredefinito()
@@ -713,7 +713,7 @@ Partial Public Class Procedura_guidata
         ElseIf sender.Equals(ComboBoxTipo8_mV) Then
             If ComboBoxTipo8_mV.SelectedIndex = 0 Then
                 ComboBoxTipo8.SelectedIndex = 0
-            Else
+            ElseIf ComboBoxTipo8.SelectedIndex = 0 Then
                 ComboBoxTipo8.SelectedIndex = 1
             End If
             AbilitaVisualizzazioneValorePredefinito()

@@ -20,7 +20,7 @@ Public Class clsSeriale
     ''' </summary>
     Public Sub Serial_Open(ByVal name As String, ByVal baud As Integer, ByVal parity As Parity, ByVal dataBits As Integer, ByVal stopBits As StopBits, ByVal readTimeout As Integer, ByVal handshake As Handshake)
         Serial_Close()
-        Dim settings As New List(Of String) From {"-F", name, CStr(baud), "cs" & dataBits, "raw", "-echo", "min", "0", "time", CStr(Math.Max(1, Math.Min(255, (readTimeout + 99) \ 100)))}
+        Dim settings As New List(Of String) From {"-F", name, CStr(baud), "cs" & dataBits, "raw", "clocal", "-echo", "min", "0", "time", CStr(Math.Max(1, Math.Min(255, (readTimeout + 99) \ 100)))}
         settings.AddRange(If(parity = Parity.None, {"-parenb"}, If(parity = Parity.Odd, {"parenb", "parodd"}, {"parenb", "-parodd"})))
         settings.Add(If(stopBits = StopBits.Two, "cstopb", "-cstopb"))
         settings.Add(If(handshake = Handshake.RequestToSend OrElse handshake = Handshake.RequestToSendXOnXOff, "crtscts", "-crtscts"))
