@@ -109,15 +109,102 @@ Public Class ModuleTests
 
     <Fact>
     Public Sub LoadFromAModuleThatDoesNotAnswerFails()
-        Using w As New Wizard()
-            Using m As New Modulo("1")
-                Connect(w, 1)
-            End Using
+        Using m As New Modulo("1"), w As New Wizard()
+            Connect(w, 1)
+            m.Silence()
             w.Form.btnModCfg.PerformClick()
             w.Form.btnLoadStrum.PerformClick()
             Assert.Same(w.Form.TabPage30, w.Page)
-            Assert.Contains(Wizard.Text("ReadErr"), w.Messages)
+            Assert.Equal(Wizard.Text("ReadErr"), w.Messages.Last())
             Assert.Equal(Wizard.Text("StNonConnesso"), w.Form.txtStato.Text)
+        End Using
+    End Sub
+
+    ''' <summary>New configuration, every page forward to the summary.</summary>
+    Friend Shared Sub NewConfiguration(ByVal w As Wizard)
+        w.Form.btnNuovaCfg.PerformClick()
+        For i As Integer = 1 To 6
+            w.Form.btnAvanti.PerformClick()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SendWritesTheConfigurationToTheModule()
+        Using m As New Modulo("1"), w As New Wizard()
+            Connect(w, 1)
+            NewConfiguration(w)
+            Dim f = w.Form
+            f.ComboBoxTipo2.SelectedIndex = 0
+            f.ComboBoxComportamentoGuasto3.SelectedIndex = 1
+            f.NumericUpDownForzaturaVal1.Value = 321
+            f.ComboBoxReiezioneFreqRete.SelectedIndex = 1
+            f.ComboBoxTipoFloatingPoint.SelectedIndex = 1
+            f.cmbMBon.SelectedIndex = 1
+            f.NumericUpDownModbusNewAddr.Value = 9
+            f.ComboBoxNewParity.SelectedIndex = 2
+            f.ComboBoxNewBaud.SelectedIndex = 3
+            f.NumericUpDownModbusDelayResponse.Value = 20
+            Assert.Same(f.TabPage26, w.Page)
+            f.Btn_InviaCfg.PerformClick()
+            Assert.Equal(Wizard.Text("SendOk"), w.Messages.Last())
+            w.WaitFor(Function() m.Register(40) >= 0, 5)
+            Assert.Equal({9 * 256 + 2, 3 * 256 + 20, &H9910, &HD911, &HD911, &HD911, &H8060, 321, 0, 0, 0, 0, 0, 0, 0, &HCCCC},
+                         {51, 52, 53, 54, 55, 56, 57, 58, 59, 60, 61, 62, 63, 64, 65, 40}.Select(AddressOf m.Register))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SendToAModuleThatDoesNotAnswerFails()
+        Using m As New Modulo("1"), w As New Wizard()
+            Connect(w, 1)
+            m.Silence()
+            NewConfiguration(w)
+            w.Form.Btn_InviaCfg.PerformClick()
+            Assert.Equal(Wizard.Text("SendErr"), w.Messages.Last())
+            Assert.Same(w.Form.TabPage26, w.Page)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SendToSeveralGivesTheModuleItsNewAddress()
+        Using m As New Modulo("1"), w As New Wizard()
+            Connect(w, 1)
+            w.Form.btnModCfg.PerformClick()
+            w.Form.btnLoadStrum.PerformClick()
+            w.Form.btnSendStrum.PerformClick()
+            Assert.Equal(Wizard.Text("SendOk"), w.Messages.Last())
+            Assert.Same(w.Form.TabPage29, w.Page)
+            w.Form.btnSendMultipleStrum.PerformClick()
+            Assert.Same(w.Form.TabPage10, w.Page)
+            w.Form.numAddrSendMult.Value = 7
+            w.Form.btn_sendClone.PerformClick()
+            Assert.Equal(Wizard.Text("SendOk"), w.Messages.Last())
+            Assert.True(w.WaitFor(Function() m.Written.Contains("address 7"), 5))
+            w.Form.ButtonHome.PerformClick()
+            w.Form.btnIndietro.PerformClick()
+            Connect(w, 7)
+            Assert.Same(w.Form.TabPage27, w.Page)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TestShowsTheLiveReadingsUntilTheLinkIsLost()
+        Using w As New Wizard(), m As New Modulo("1", "1=" & (&H8000 Or &H400), "53=" & &HC000, "54=" & &HE000, "55=" & &H8000, "56=0", "57=" & &H8000, "10=0", "11=16256", "14=0", "15=16672", "27=65526")
+                Connect(w, 1)
+                w.Form.btnTestCfg.PerformClick()
+                Assert.Same(w.Form.TabPage33, w.Page)
+                Assert.True(w.WaitFor(Function() w.Form.pBarReading.Value = 100))
+                Dim f = w.Form
+                Assert.Equal({"1.00 " & ChrW(176) & "C", "10.00 mV", "-1 " & ChrW(176) & "C", "-1 " & ChrW(176) & "C", "23.5 " & ChrW(176) & "C"},
+                             {f.TextBoxMisuraFloat1.Text, f.TextBoxMisuraFloat3.Text, f.TextBoxGiuntofreddo1.Text, f.TextBoxGiuntofreddo2.Text, f.TextBoxGiuntofreddo3.Text})
+                Assert.Equal({True, True, True, True, True, False, False, False},
+                             {f.gboxTestConf1, f.gboxTestConf2, f.gboxTestConf3, f.gboxTestConf4, f.gboxTestConf5, f.gboxTestConf6, f.gboxTestConf7, f.gboxTestConf8}.Select(Function(g) g.Enabled))
+                Dim lit = Function(p As PictureBox) CType(p.BackgroundImage, Bitmap).GetPixel(0, 0).R > 200
+                Assert.Equal({True, True, False, False, True, False},
+                             {f.PictureBoxGuastoCanale1, f.PictureBoxGuastoCanale2, f.PictureBoxGuastoCanale3, f.PictureBoxGuastoSensore1, f.PictureBoxGuastoSensore2, f.PictureBoxGuastoSensore3}.Select(lit))
+            m.Silence()
+            Assert.True(w.WaitFor(Function() w.Page Is w.Form.TabPage30, 10))
+            Assert.Equal(Wizard.Text("CambioParModbus"), w.Messages.Last())
         End Using
     End Sub
 

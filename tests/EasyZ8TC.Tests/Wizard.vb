@@ -10,7 +10,22 @@ Public Class Wizard
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>The answers to the questions to come: True for OK, False for Cancel.</summary>
     Public ReadOnly Answers As New Queue(Of Boolean)
+    ''' <summary>The files to give the file dialogs to come; with none left a file dialog is cancelled.</summary>
+    Public ReadOnly Files As New Queue(Of String)
+    ''' <summary>The language to choose in the language dialog; with none it is cancelled.</summary>
+    Public Language As String
+    ''' <summary>The folders the file dialogs started in.</summary>
+    Public ReadOnly Folders As New List(Of String)
     Private WithEvents dialogs As New Timer With {.Interval = 100}
+
+    ''' <summary>Under the test host the program's files stand beside the tests, not beside the host.</summary>
+    Public Shared ReadOnly DefaultIni As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.z8tc")
+
+    Shared Sub New()
+        Procedura_guidata.default_ini = DefaultIni
+        ' Mono's file dialog starts on the Desktop when it is given no folder, and warns when that is missing.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
+    End Sub
 
     Public Sub New()
         Form.Show()
@@ -32,7 +47,24 @@ Public Class Wizard
     End Property
 
     Private Sub dialogs_Tick(sender As Object, e As EventArgs) Handles dialogs.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+        ' A file dialog's form stays in OpenForms, hidden, after it closes.
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible).ToList()
+            If f.GetType().Name = "DialogForm" Then
+                Dim all = f.Controls.Cast(Of Control)()
+                Folders.Add(all.First(Function(c) c.GetType().Name = "DirComboBox").Text)
+                Dim button As String = "Cancel"
+                If Files.Count > 0 Then
+                    all.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Files.Dequeue()
+                    button = If(f.Text = Text("SelSaveFile"), "Save", "Open")
+                End If
+                all.OfType(Of Button).First(Function(b) b.Text = button).PerformClick()
+            End If
+            Dim l = TryCast(f, frmSelezioneLinguaggio)
+            If l IsNot Nothing AndAlso Language Is Nothing Then l.btnAnnulla.PerformClick()
+            If l IsNot Nothing AndAlso Language IsNot Nothing Then
+                l.cmbLingua.SelectedItem = Language
+                l.btnOK.PerformClick()
+            End If
             Dim m = TryCast(f, frmVisualizzaMessaggio)
             If m Is Nothing Then Continue For
             Messages.Add(m.lblMessaggio.Text)
@@ -54,11 +86,25 @@ Public Class Wizard
         Return done()
     End Function
 
+    ''' <summary>Runs body with the user's INI file as it is, and puts the file back as it was.</summary>
+    Public Shared Sub WithUserIni(ByVal body As Action(Of String))
+        Dim ini As String
+        Using w As New Wizard()
+            ini = w.Form.inifile
+        End Using
+        Dim before As String = If(File.Exists(ini), File.ReadAllText(ini), Nothing)
+        Try
+            body(ini)
+        Finally
+            If before Is Nothing Then File.Delete(ini) Else File.WriteAllText(ini, before)
+        End Try
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         dialogs.Stop()
         Answers.Enqueue(True)
         dialogs.Start()
-        Form.Close()
+        If Not Form.IsDisposed Then Form.Close()
         Form.Dispose()
         dialogs.Dispose()
     End Sub
@@ -103,11 +149,16 @@ Public Class Modulo
         End SyncLock
     End Function
 
+    ''' <summary>Stops the module; its line stays.</summary>
+    Public Sub Silence()
+        If Not modulo.HasExited Then modulo.Kill()
+        modulo.WaitForExit()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
-        modulo.Kill()
+        Silence()
         socat.Kill()
         socat.WaitForExit()
-        modulo.WaitForExit()
     End Sub
 
 End Class
