@@ -18,7 +18,7 @@ Public Class frmSelezioneLinguaggio
         MaximizeBox = False
         MinimizeBox = False
         ShowInTaskbar = False
-        StartPosition = FormStartPosition.CenterParent
+        StartPosition = FormStartPosition.CenterScreen
         BackColor = Color.LightSkyBlue
         ClientSize = New Size(260, 100)
         Text = "Language / Lingua"

@@ -18,14 +18,14 @@ Public Class frmVisualizzaMessaggio
         ClientSize = New Size(Math.Min(420, size.Width), 170)
         Me.Location = New Point(location.X + (size.Width - Width) \ 2, location.Y + (size.Height - Height) \ 2)
         Me.Text = "EasyZ8TC"
-        lblMessaggio.SetBounds(12, 12, ClientSize.Width - 24, 100)
+        lblMessaggio.SetBounds(12, 12, ClientSize.Width - 24, 90)
         lblMessaggio.Text = text
         btnOK.Text = "OK"
         btnOK.DialogResult = DialogResult.OK
-        btnOK.SetBounds(ClientSize.Width - 192, 125, 85, 30)
+        btnOK.SetBounds(ClientSize.Width - 192, 110, 85, 30)
         btnAnnulla.Text = "Cancel"
         btnAnnulla.DialogResult = DialogResult.Cancel
-        btnAnnulla.SetBounds(ClientSize.Width - 97, 125, 85, 30)
+        btnAnnulla.SetBounds(ClientSize.Width - 97, 110, 85, 30)
         btnAnnulla.Visible = (mode = 2)
         If mode <> 2 Then btnOK.Left = btnAnnulla.Left
         Controls.AddRange(New Control() {lblMessaggio, btnOK, btnAnnulla})
