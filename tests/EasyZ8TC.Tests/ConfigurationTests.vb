@@ -102,57 +102,54 @@ Public Class ConfigurationTests
 
     <Fact>
     Public Sub ASavedFileLoadsBackEveryValue()
-        Dim ini As String = Nothing, before As String = Nothing
         Dim folder As String = Path.Combine(Path.GetTempPath(), "z8tc-" & Guid.NewGuid().ToString("N"))
         Dim file As String = Path.Combine(folder, "saved.z8tc")
         Directory.CreateDirectory(folder)
-        Dim saved As String()
         Try
-            Using w As New Wizard()
-                ini = w.Form.inifile
-                before = If(IO.File.Exists(ini), IO.File.ReadAllText(ini), Nothing)
-            End Using
-            Controlli.clsINI.INI_SCRIVI(ini, "GENERAL", "WORKING DIR", folder)
-            Using w As New Wizard()
-                Offline(w)
-                w.Form.btnNuovaCfg.PerformClick()
-                Dim f = w.Form
-                f.ComboBoxTipo3.SelectedIndex = 5
-                f.ComboBoxTipo4.SelectedIndex = 0
-                f.ComboBoxUnitaMisura5_6.SelectedIndex = 1
-                f.ComboBoxFiltraggio7_8.SelectedIndex = 6
-                f.ComboBoxComportamentoGuasto8.SelectedIndex = 1
-                f.NumericUpDownForzaturaVal1.Value = 1234
-                f.ComboBoxReiezioneFreqRete.SelectedIndex = 1
-                f.ComboBoxTipoFloatingPoint.SelectedIndex = 1
-                f.cmbMBon.SelectedIndex = 1
-                f.NumericUpDownModbusNewAddr.Value = 42
-                f.ComboBoxNewParity.SelectedIndex = 1
-                f.NumericUpDownModbusDelayResponse.Value = 9
-                For i As Integer = 1 To 6
-                    f.btnAvanti.PerformClick()
-                Next
-                saved = Snapshot(f)
-                w.Files.Enqueue(file)
-                f.btnSaveCfgFile.PerformClick()
-                Assert.Equal({Path.GetFileName(folder)}, w.Folders)
-            End Using
-            Dim keys = IO.File.ReadAllLines(file).Skip(1).Select(Function(l) l.Substring(0, l.IndexOf("="))).ToArray()
-            Assert.Equal(51, keys.Length)
-            Assert.Contains("ENABLE INPUT4", keys)
-            Assert.Equal("1", Controlli.clsINI.INI_LEGGI(file, "CONFIGURATION", "ENABLE INPUT4", ""))
-            Assert.Equal("Thermocouple T,5", Controlli.clsINI.INI_LEGGI(file, "CONFIGURATION", "INPUT3 TYPE", ""))
-            Using w As New Wizard()
-                Offline(w)
-                w.Form.btnModCfg.PerformClick()
-                w.Files.Enqueue(file)
-                w.Form.btnLoadFile.PerformClick()
-                Assert.Empty(w.Messages)
-                Assert.Same(w.Form.TabPage29, w.Page)
-                Assert.Equal(saved, Snapshot(w.Form))
-            End Using
+            Wizard.WithUserIni(
+                Sub(ini)
+                    Controlli.clsINI.INI_SCRIVI(ini, "GENERAL", "WORKING DIR", folder)
+                    Dim saved As String()
+                    Using w As New Wizard()
+                        Offline(w)
+                        w.Form.btnNuovaCfg.PerformClick()
+                        Dim f = w.Form
+                        f.ComboBoxTipo3.SelectedIndex = 5
+                        f.ComboBoxTipo4.SelectedIndex = 0
+                        f.ComboBoxUnitaMisura5_6.SelectedIndex = 1
+                        f.ComboBoxFiltraggio7_8.SelectedIndex = 6
+                        f.ComboBoxComportamentoGuasto8.SelectedIndex = 1
+                        f.NumericUpDownForzaturaVal1.Value = 1234
+                        f.ComboBoxReiezioneFreqRete.SelectedIndex = 1
+                        f.ComboBoxTipoFloatingPoint.SelectedIndex = 1
+                        f.cmbMBon.SelectedIndex = 1
+                        f.NumericUpDownModbusNewAddr.Value = 42
+                        f.ComboBoxNewParity.SelectedIndex = 1
+                        f.NumericUpDownModbusDelayResponse.Value = 9
+                        For i As Integer = 1 To 6
+                            f.btnAvanti.PerformClick()
+                        Next
+                        saved = Snapshot(f)
+                        w.Files.Enqueue(file)
+                        f.btnSaveCfgFile.PerformClick()
+                        Assert.Equal({Path.GetFileName(folder)}, w.Folders)
+                    End Using
+                    Dim keys = IO.File.ReadAllLines(file).Skip(1).Select(Function(l) l.Substring(0, l.IndexOf("="))).ToArray()
+                    Assert.Equal(51, keys.Length)
+                    Assert.Contains("ENABLE INPUT4", keys)
+                    Assert.Equal("1", Controlli.clsINI.INI_LEGGI(file, "CONFIGURATION", "ENABLE INPUT4", ""))
+                    Assert.Equal("Thermocouple T,5", Controlli.clsINI.INI_LEGGI(file, "CONFIGURATION", "INPUT3 TYPE", ""))
+                    Using w As New Wizard()
+                        Offline(w)
+                        w.Form.btnModCfg.PerformClick()
+                        w.Files.Enqueue(file)
+                        w.Form.btnLoadFile.PerformClick()
+                        Assert.Empty(w.Messages)
+                        Assert.Same(w.Form.TabPage29, w.Page)
+                        Assert.Equal(saved, Snapshot(w.Form))
+                    End Using
+                End Sub)
         Finally
-            If before Is Nothing Then IO.File.Delete(ini) Else IO.File.WriteAllText(ini, before)
             Directory.Delete(folder, True)
         End Try
     End Sub

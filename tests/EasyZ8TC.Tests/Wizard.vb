@@ -89,8 +89,8 @@ Public Class Wizard
     ''' <summary>Runs body with the user's INI file as it is, and puts the file back as it was.</summary>
     Public Shared Sub WithUserIni(ByVal body As Action(Of String))
         Dim ini As String
-        Using w As New Wizard()
-            ini = w.Form.inifile
+        Using f As New Procedura_guidata()
+            ini = f.inifile
         End Using
         Dim before As String = If(File.Exists(ini), File.ReadAllText(ini), Nothing)
         Try
