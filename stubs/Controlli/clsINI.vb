@@ -10,12 +10,10 @@ Public Class clsINI
         Dim inSection As Boolean = False
         For Each line As String In System.IO.File.ReadAllLines(file)
             Dim t As String = line.Trim()
-            If t.StartsWith("[") AndAlso t.EndsWith("]") Then
-                inSection = String.Equals(t.Substring(1, t.Length - 2).Trim(), section, StringComparison.OrdinalIgnoreCase)
-            ElseIf inSection AndAlso t.Contains("=") Then
-                If String.Equals(t.Substring(0, t.IndexOf("=")).Trim(), key, StringComparison.OrdinalIgnoreCase) Then
-                    Return t.Substring(t.IndexOf("=") + 1).Trim()
-                End If
+            If Header(t) IsNot Nothing Then
+                inSection = Same(Header(t), section)
+            ElseIf inSection AndAlso Same(KeyOf(t), key) Then
+                Return t.Substring(t.IndexOf("=") + 1).Trim()
             End If
         Next
         Return def
@@ -34,14 +32,14 @@ Public Class clsINI
         Dim insertAt As Integer = -1
         For i As Integer = 0 To lines.Count - 1
             Dim t As String = lines(i).Trim()
-            If t.StartsWith("[") AndAlso t.EndsWith("]") Then
+            If Header(t) IsNot Nothing Then
                 If sectionAt >= 0 Then Exit For
-                If String.Equals(t.Substring(1, t.Length - 2).Trim(), section, StringComparison.OrdinalIgnoreCase) Then
+                If Same(Header(t), section) Then
                     sectionAt = i
                     insertAt = i + 1
                 End If
-            ElseIf sectionAt >= 0 AndAlso t.Contains("=") Then
-                If String.Equals(t.Substring(0, t.IndexOf("=")).Trim(), key, StringComparison.OrdinalIgnoreCase) Then
+            ElseIf sectionAt >= 0 AndAlso KeyOf(t) IsNot Nothing Then
+                If Same(KeyOf(t), key) Then
                     lines(i) = key & "=" & value
                     System.IO.File.WriteAllLines(file, lines)
                     Return
@@ -56,5 +54,19 @@ Public Class clsINI
         lines.Insert(insertAt, key & "=" & value)
         System.IO.File.WriteAllLines(file, lines)
     End Sub
+
+    ''' <summary>The section a trimmed [section] line names, or Nothing.</summary>
+    Private Shared Function Header(ByVal t As String) As String
+        Return If(t.StartsWith("[") AndAlso t.EndsWith("]"), t.Substring(1, t.Length - 2).Trim(), Nothing)
+    End Function
+
+    ''' <summary>The key of a trimmed key=value line, or Nothing.</summary>
+    Private Shared Function KeyOf(ByVal t As String) As String
+        Return If(t.Contains("="), t.Substring(0, t.IndexOf("=")).Trim(), Nothing)
+    End Function
+
+    Private Shared Function Same(ByVal a As String, ByVal b As String) As Boolean
+        Return String.Equals(a, b, StringComparison.OrdinalIgnoreCase)
+    End Function
 
 End Class
