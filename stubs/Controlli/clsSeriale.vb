@@ -1,11 +1,14 @@
 ' Stand-in for the maker's serial port class (Controlli.clsSeriale), which can't be had. Mono's
 ' SerialPort can't open the pseudo-terminal that stands for the module's line here, so the line
-' is set with stty and then read and written through a FileStream on the port.
+' is set with stty and then read and written through two FileStreams on the port, one each way:
+' under Mono one FileStream's buffer, shared by reads and writes, would send bytes read before
+' with the next write.
 Imports System.IO.Ports
 
 Public Class clsSeriale
 
     Private port As FileStream
+    Private output As FileStream
 
     ''' <summary>
     ''' The serial ports of this machine.
@@ -31,7 +34,8 @@ Public Class clsSeriale
             stty.WaitForExit()
             If stty.ExitCode <> 0 Then Throw New IOException(name & ": " & err.Trim())
         End Using
-        port = New FileStream(name, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+        port = New FileStream(name, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
+        output = New FileStream(name, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
     End Sub
 
     Public Function Serial_isOpen() As Boolean
@@ -40,12 +44,14 @@ Public Class clsSeriale
 
     Public Sub Serial_Close()
         If port IsNot Nothing Then port.Dispose()
+        If output IsNot Nothing Then output.Dispose()
         port = Nothing
+        output = Nothing
     End Sub
 
     Public Sub Write(ByVal data As Byte())
-        port.Write(data, 0, data.Length)
-        port.Flush()
+        output.Write(data, 0, data.Length)
+        output.Flush()
     End Sub
 
     ''' <summary>

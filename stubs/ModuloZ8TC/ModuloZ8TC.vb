@@ -37,45 +37,41 @@ Module ModuloZ8TC
         Dim buffer(255) As Byte
         Do
             Dim n As Integer = line.Read(buffer, 0, buffer.Length)
-            ' A silence ends a frame: what is left is dropped.
+            ' A silence ends a frame: the bytes between two silences are one frame, and one that
+            ' is not a good request is dropped whole.
             If n = 0 Then frame.Clear()
             For i As Integer = 0 To n - 1
                 frame.Add(buffer(i))
             Next
-            Do While frame.Count >= 8
-                Dim f As Byte() = frame.GetRange(0, 8).ToArray()
-                If clsModbus.Crc16(f, 6) <> f(6) + f(7) * 256 Then
-                    frame.RemoveAt(0)
-                    Continue Do
-                End If
-                frame.RemoveRange(0, 8)
-                If f(0) <> address Then Continue Do
-                Dim reg As Integer = f(2) * 256 + f(3)
-                Dim value As Integer = f(4) * 256 + f(5)
-                Dim reply As New List(Of Byte) From {f(0), f(1)}
-                If f(1) = 3 AndAlso value >= 1 AndAlso reg + value <= regs.Length Then
-                    reply.Add(CByte(2 * value))
-                    For r As Integer = reg To reg + value - 1
-                        reply.Add(CByte(regs(r) >> 8))
-                        reply.Add(CByte(regs(r) And 255))
-                    Next
-                ElseIf f(1) = 6 AndAlso reg < regs.Length Then
-                    regs(reg) = value
-                    Console.WriteLine(reg & "=" & value)
-                    reply.AddRange(New Byte() {f(2), f(3), f(4), f(5)})
-                Else
-                    Continue Do
-                End If
-                Dim crc As Integer = clsModbus.Crc16(reply.ToArray(), reply.Count)
-                reply.Add(CByte(crc And 255))
-                reply.Add(CByte(crc >> 8))
-                line.Write(reply.ToArray())
-                ' The reset that ends a send: the module restarts at the address of register 51.
-                If f(1) = 6 AndAlso reg = 40 Then
-                    address = regs(51) >> 8
-                    Console.WriteLine("address " & address)
-                End If
-            Loop
+            If frame.Count <> 8 OrElse clsModbus.Crc16(frame.ToArray(), 6) <> frame(6) + frame(7) * 256 Then Continue Do
+            Dim f As Byte() = frame.ToArray()
+            frame.Clear()
+            If f(0) <> address Then Continue Do
+            Dim reg As Integer = f(2) * 256 + f(3)
+            Dim value As Integer = f(4) * 256 + f(5)
+            Dim reply As New List(Of Byte) From {f(0), f(1)}
+            If f(1) = 3 AndAlso value >= 1 AndAlso reg + value <= regs.Length Then
+                reply.Add(CByte(2 * value))
+                For r As Integer = reg To reg + value - 1
+                    reply.Add(CByte(regs(r) >> 8))
+                    reply.Add(CByte(regs(r) And 255))
+                Next
+            ElseIf f(1) = 6 AndAlso reg < regs.Length Then
+                regs(reg) = value
+                Console.WriteLine(reg & "=" & value)
+                reply.AddRange(New Byte() {f(2), f(3), f(4), f(5)})
+            Else
+                Continue Do
+            End If
+            Dim crc As Integer = clsModbus.Crc16(reply.ToArray(), reply.Count)
+            reply.Add(CByte(crc And 255))
+            reply.Add(CByte(crc >> 8))
+            line.Write(reply.ToArray())
+            ' The reset that ends a send: the module restarts at the address of register 51.
+            If f(1) = 6 AndAlso reg = 40 Then
+                address = regs(51) >> 8
+                Console.WriteLine("address " & address)
+            End If
         Loop
     End Sub
 
