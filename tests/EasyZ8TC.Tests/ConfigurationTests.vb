@@ -21,6 +21,15 @@ Public Class ConfigurationTests
         w.Form.btnOffline.PerformClick()
     End Sub
 
+    ''' <summary>Offline, the default file loaded, then sent: the send first looks for a module.</summary>
+    Friend Shared Sub OfflineSend(ByVal w As Wizard)
+        Offline(w)
+        w.Form.btnModCfg.PerformClick()
+        w.Files.Enqueue(Wizard.DefaultIni)
+        w.Form.btnLoadFile.PerformClick()
+        w.Form.btnSendStrum.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub NewConfigurationTakesTheDefaultsAndWalksThePages()
         Using w As New Wizard()
@@ -175,11 +184,7 @@ Public Class ConfigurationTests
     <Fact>
     Public Sub AnOfflineSendLooksForAModuleAndGoesBackToTheConnectionPage()
         Using m As New Modulo("1"), w As New Wizard()
-            Offline(w)
-            w.Form.btnModCfg.PerformClick()
-            w.Files.Enqueue(Wizard.DefaultIni)
-            w.Form.btnLoadFile.PerformClick()
-            w.Form.btnSendStrum.PerformClick()
+            OfflineSend(w)
             Assert.Same(w.Form.TabPage30, w.Page)
             Assert.Equal({False, True, True}, {w.Form.btnIndietro.Enabled, w.Form.btnAvanti.Enabled, w.Form.Timer2.Enabled})
             Assert.Empty(w.Messages)

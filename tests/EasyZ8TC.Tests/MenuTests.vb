@@ -59,11 +59,7 @@ Public Class MenuTests
     Public Sub ExitAsksAndClosesTheOpenPort()
         Using m As New Modulo("1"), w As New Wizard()
             ' An offline send leaves the port open on the module it found.
-            ConfigurationTests.Offline(w)
-            w.Form.btnModCfg.PerformClick()
-            w.Files.Enqueue(Wizard.DefaultIni)
-            w.Form.btnLoadFile.PerformClick()
-            w.Form.btnSendStrum.PerformClick()
+            ConfigurationTests.OfflineSend(w)
             Dim port = CType(GetType(Procedura_guidata).GetField("mCom", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(w.Form), clsSeriale)
             Assert.True(port.Serial_isOpen())
             w.Answers.Enqueue(False)

@@ -75,8 +75,7 @@ Public Class ModuleTests
     <Fact>
     Public Sub OfflineLeavesOnlyTheSendToTheModule()
         Using w As New Wizard()
-            w.Form.btnAvanti.PerformClick()
-            w.Form.btnOffline.PerformClick()
+            ConfigurationTests.Offline(w)
             Assert.Same(w.Form.TabPage27, w.Page)
             Assert.False(w.Form.btnTestCfg.Enabled)
             Assert.False(w.Form.btnLoadStrum.Enabled)
@@ -190,18 +189,18 @@ Public Class ModuleTests
     <Fact>
     Public Sub TestShowsTheLiveReadingsUntilTheLinkIsLost()
         Using w As New Wizard(), m As New Modulo("1", "1=" & (&H8000 Or &H400), "53=" & &HC000, "54=" & &HE000, "55=" & &H8000, "56=0", "57=" & &H8000, "10=0", "11=16256", "14=0", "15=16672", "27=65526")
-                Connect(w, 1)
-                w.Form.btnTestCfg.PerformClick()
-                Assert.Same(w.Form.TabPage33, w.Page)
-                Assert.True(w.WaitFor(Function() w.Form.pBarReading.Value = 100))
-                Dim f = w.Form
-                Assert.Equal({"1.00 " & ChrW(176) & "C", "10.00 mV", "-1 " & ChrW(176) & "C", "-1 " & ChrW(176) & "C", "23.5 " & ChrW(176) & "C"},
-                             {f.TextBoxMisuraFloat1.Text, f.TextBoxMisuraFloat3.Text, f.TextBoxGiuntofreddo1.Text, f.TextBoxGiuntofreddo2.Text, f.TextBoxGiuntofreddo3.Text})
-                Assert.Equal({True, True, True, True, True, False, False, False},
-                             {f.gboxTestConf1, f.gboxTestConf2, f.gboxTestConf3, f.gboxTestConf4, f.gboxTestConf5, f.gboxTestConf6, f.gboxTestConf7, f.gboxTestConf8}.Select(Function(g) g.Enabled))
-                Dim lit = Function(p As PictureBox) CType(p.BackgroundImage, Bitmap).GetPixel(0, 0).R > 200
-                Assert.Equal({True, True, False, False, True, False},
-                             {f.PictureBoxGuastoCanale1, f.PictureBoxGuastoCanale2, f.PictureBoxGuastoCanale3, f.PictureBoxGuastoSensore1, f.PictureBoxGuastoSensore2, f.PictureBoxGuastoSensore3}.Select(lit))
+            Connect(w, 1)
+            w.Form.btnTestCfg.PerformClick()
+            Assert.Same(w.Form.TabPage33, w.Page)
+            Assert.True(w.WaitFor(Function() w.Form.pBarReading.Value = 100))
+            Dim f = w.Form
+            Assert.Equal({"1.00 " & ChrW(176) & "C", "10.00 mV", "-1 " & ChrW(176) & "C", "-1 " & ChrW(176) & "C", "23.5 " & ChrW(176) & "C"},
+                         {f.TextBoxMisuraFloat1.Text, f.TextBoxMisuraFloat3.Text, f.TextBoxGiuntofreddo1.Text, f.TextBoxGiuntofreddo2.Text, f.TextBoxGiuntofreddo3.Text})
+            Assert.Equal({True, True, True, True, True, False, False, False},
+                         {f.gboxTestConf1, f.gboxTestConf2, f.gboxTestConf3, f.gboxTestConf4, f.gboxTestConf5, f.gboxTestConf6, f.gboxTestConf7, f.gboxTestConf8}.Select(Function(g) g.Enabled))
+            Dim lit = Function(p As PictureBox) CType(p.BackgroundImage, Bitmap).GetPixel(0, 0).R > 200
+            Assert.Equal({True, True, False, False, True, False},
+                         {f.PictureBoxGuastoCanale1, f.PictureBoxGuastoCanale2, f.PictureBoxGuastoCanale3, f.PictureBoxGuastoSensore1, f.PictureBoxGuastoSensore2, f.PictureBoxGuastoSensore3}.Select(lit))
             m.Silence()
             Assert.True(w.WaitFor(Function() w.Page Is w.Form.TabPage30, 10))
             Assert.Equal(Wizard.Text("CambioParModbus"), w.Messages.Last())
