@@ -512,7 +512,7 @@ Partial Public Class Procedura_guidata
             mRtu.Address = addr
             Dim reply As Integer() = New Integer() {}
             reply = mRtu.Read_Holding_Registers(0, 1)
-            If (reply.Length = 1 AndAlso CInt(reply(0) / 256) = 24) Then
+            If (reply.Length = 1 AndAlso reply(0) \ 256 = 24) Then
                 Return True
             Else
                 mCom.Serial_Close()
@@ -566,6 +566,8 @@ Partial Public Class Procedura_guidata
 
                 End If
             End If
+            mCom.Serial_Close()
+            Return False
         Catch ex As Exception
             If (mCom.Serial_isOpen()) Then
                 mCom.Serial_Close()

@@ -339,28 +339,28 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 64
+            pBar1.Value = 90
             d = New Integer() {NumericUpDownForzaturaVal6.Value}
             reply = mRtu.Write_Single_Register(&H3F, d(0))
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 72
+            pBar1.Value = 92
             d = New Integer() {NumericUpDownForzaturaVal7.Value}
             reply = mRtu.Write_Single_Register(&H40, d(0))
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 80
+            pBar1.Value = 94
             d = New Integer() {NumericUpDownForzaturaVal8.Value}
             reply = mRtu.Write_Single_Register(&H41, d(0))
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 88
+            pBar1.Value = 96
             'write RANDOM word to word 40, for force reset
             mRtu.Write_Single_Register(40, &HCCCC)
             pBar1.Value = 100

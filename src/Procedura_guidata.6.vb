@@ -170,11 +170,12 @@ Partial Public Class Procedura_guidata
 
     Private Sub checkVersione()
         Dim v As Version = Nothing, url As String = ""
+        Dim reader As Xml.XmlTextReader = Nothing
 
         Try
             Dim updateFile As String
             updateFile = INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
-            Dim reader As New Xml.XmlTextReader(updateFile)
+            reader = New Xml.XmlTextReader(updateFile)
             reader.XmlResolver = Nothing
             reader.MoveToContent()
             Dim nodeName As String = ""
@@ -201,6 +202,7 @@ Partial Public Class Procedura_guidata
                 visualizzaMsg(My.Resources.versioneAggiornata)
             End If
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             visualizzaMsgErrore(My.Resources.Aggiornamento, ex)
         End Try
     End Sub

@@ -31,6 +31,21 @@ Public Class ModuleTests
     End Sub
 
     <Fact>
+    Public Sub ManualConnectionTakesTheDeviceTypeFromTheHighByte()
+        ' Type 24 with a release above 128 is the module; type 23 with one is not.
+        Using m As New Modulo("1", "0=" & (24 * 256 + 129)), w As New Wizard()
+            Connect(w, 1)
+            Assert.Same(w.Form.TabPage27, w.Page)
+            Assert.Equal(Wizard.Text("StConnesso") & "129", w.Form.txtStato.Text)
+        End Using
+        Using m As New Modulo("1", "0=" & (23 * 256 + 200)), w As New Wizard()
+            Connect(w, 1)
+            Assert.Same(w.Form.TabPage1, w.Page)
+            Assert.Equal(Wizard.Text("NonConnessoaZ"), w.Messages.Last())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AutomaticSearchFindsTheModule()
         Using m As New Modulo("5"), w As New Wizard()
             w.Form.btnAvanti.PerformClick()
