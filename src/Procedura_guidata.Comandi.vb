@@ -152,7 +152,7 @@ Partial Public Class Procedura_guidata
         showHelp()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
+    Private Sub ButtonHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
         Timer4.Stop()
         Timer3.Stop()
         Timer2.Stop()

@@ -106,8 +106,8 @@ Partial Public Class Procedura_guidata
             ' The baud item text must have a space after the number: "9600 bps" gives 9600.
             ' Without a space IndexOf returns -1, Substring throws, and the Catch reports a send
             ' error.
-            Dim temp As String = cmbModbusBaud.Items.Item(cmbModbusBaud.SelectedIndex)
-            temp = temp.Substring(0, temp.IndexOf(" "))
+            Dim mBaud As String = cmbModbusBaud.Items.Item(cmbModbusBaud.SelectedIndex)
+            mBaud = mBaud.Substring(0, mBaud.IndexOf(" "))
             Dim p As Parity
             ' Parity index 0 is None, 2 is Even, and any other index is Odd.
             If (cmbModbusParity.SelectedIndex = 0) Then
@@ -117,7 +117,7 @@ Partial Public Class Procedura_guidata
             Else
                 p = Parity.Odd
             End If
-            mCom.Serial_Open(cmbModbusCom.Items.Item(cmbModbusCom.SelectedIndex), CInt(temp), p, 8, StopBits.One, 300, Handshake.None)
+            mCom.Serial_Open(cmbModbusCom.Items.Item(cmbModbusCom.SelectedIndex), CInt(mBaud), p, 8, StopBits.One, 300, Handshake.None)
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
             mRtu.Address = numModbusAddr.Value

@@ -452,11 +452,11 @@ Partial Public Class Procedura_guidata
             End If
 
             'Leggo stato dei canali
-            Dim t As Integer, t1 As Integer
-            Dim t2 As Integer, t3 As Integer
+            Dim attivo1 As Integer, attivo2 As Integer
+            Dim attivo3 As Integer, attivo4 As Integer
 
-            Dim t4 As Integer, t5 As Integer
-            Dim t6 As Integer, t7 As Integer
+            Dim attivo5 As Integer, attivo6 As Integer
+            Dim attivo7 As Integer, attivo8 As Integer
 
             Dim regs(-1) As Integer
             pBarReading.Value = 0
@@ -467,84 +467,84 @@ Partial Public Class Procedura_guidata
             ' are the same bits that select RTD type in receiveModbus. A clear bit disables that
             ' channel's group box.
             If regs(0) And &H8000 Then
-                t = 1
+                attivo1 = 1
             Else
-                t = 0
+                attivo1 = 0
             End If
             If regs(0) And &H4000 Then
-                t1 = 1
+                attivo2 = 1
             Else
-                t1 = 0
+                attivo2 = 0
             End If
             If regs(1) And &H8000 Then
-                t2 = 1
+                attivo3 = 1
             Else
-                t2 = 0
+                attivo3 = 0
             End If
             If regs(1) And &H4000 Then
-                t3 = 1
+                attivo4 = 1
             Else
-                t3 = 0
+                attivo4 = 0
             End If
 
             If regs(2) And &H8000 Then
-                t4 = 1
+                attivo5 = 1
             Else
-                t4 = 0
+                attivo5 = 0
             End If
             If regs(2) And &H4000 Then
-                t5 = 1
+                attivo6 = 1
             Else
-                t5 = 0
+                attivo6 = 0
             End If
             If regs(3) And &H8000 Then
-                t6 = 1
+                attivo7 = 1
             Else
-                t6 = 0
+                attivo7 = 0
             End If
             If regs(3) And &H4000 Then
-                t7 = 1
+                attivo8 = 1
             Else
-                t7 = 0
+                attivo8 = 0
             End If
 
-            If t Then
+            If attivo1 Then
                 gboxTestConf1.Enabled = True
             Else
                 gboxTestConf1.Enabled = False
             End If
-            If t1 Then
+            If attivo2 Then
                 gboxTestConf2.Enabled = True
             Else
                 gboxTestConf2.Enabled = False
             End If
-            If t2 Then
+            If attivo3 Then
                 gboxTestConf3.Enabled = True
             Else
                 gboxTestConf3.Enabled = False
             End If
-            If t3 Then
+            If attivo4 Then
                 gboxTestConf4.Enabled = True
             Else
                 gboxTestConf4.Enabled = False
             End If
 
-            If t4 Then
+            If attivo5 Then
                 gboxTestConf5.Enabled = True
             Else
                 gboxTestConf5.Enabled = False
             End If
-            If t5 Then
+            If attivo6 Then
                 gboxTestConf6.Enabled = True
             Else
                 gboxTestConf6.Enabled = False
             End If
-            If t6 Then
+            If attivo7 Then
                 gboxTestConf7.Enabled = True
             Else
                 gboxTestConf7.Enabled = False
             End If
-            If t7 Then
+            If attivo8 Then
                 gboxTestConf8.Enabled = True
             Else
                 gboxTestConf8.Enabled = False
@@ -556,7 +556,7 @@ Partial Public Class Procedura_guidata
             ' faults of channels 1 to 8. A disabled channel always shows its LEDs off, whatever
             ' the bit says.
             regs = mRtu.Read_Holding_Registers(1, 1)
-            If t Then
+            If attivo1 Then
                 If regs(0) And &H8000 Then
                     PictureBoxGuastoCanale1.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -565,7 +565,7 @@ Partial Public Class Procedura_guidata
             Else
                 PictureBoxGuastoCanale1.BackgroundImage = My.Resources.led_spento
             End If
-            If t1 Then
+            If attivo2 Then
                 If regs(0) And &H8000 Then
                     PictureBoxGuastoCanale2.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -575,7 +575,7 @@ Partial Public Class Procedura_guidata
                 PictureBoxGuastoCanale2.BackgroundImage = My.Resources.led_spento
             End If
 
-            If t2 Then
+            If attivo3 Then
                 If regs(0) And &H4000 Then
                     PictureBoxGuastoCanale3.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -584,7 +584,7 @@ Partial Public Class Procedura_guidata
             Else
                 PictureBoxGuastoCanale3.BackgroundImage = My.Resources.led_spento
             End If
-            If t3 Then
+            If attivo4 Then
                 If regs(0) And &H4000 Then
                     PictureBoxGuastoCanale4.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -594,7 +594,7 @@ Partial Public Class Procedura_guidata
                 PictureBoxGuastoCanale4.BackgroundImage = My.Resources.led_spento
             End If
 
-            If t4 Then
+            If attivo5 Then
                 If regs(0) And &H2000 Then
                     PictureBoxGuastoCanale5.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -603,7 +603,7 @@ Partial Public Class Procedura_guidata
             Else
                 PictureBoxGuastoCanale5.BackgroundImage = My.Resources.led_spento
             End If
-            If t5 Then
+            If attivo6 Then
                 If regs(0) And &H2000 Then
                     PictureBoxGuastoCanale6.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -613,7 +613,7 @@ Partial Public Class Procedura_guidata
                 PictureBoxGuastoCanale6.BackgroundImage = My.Resources.led_spento
             End If
 
-            If t6 Then
+            If attivo7 Then
                 If regs(0) And &H1000 Then
                     PictureBoxGuastoCanale7.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -622,7 +622,7 @@ Partial Public Class Procedura_guidata
             Else
                 PictureBoxGuastoCanale7.BackgroundImage = My.Resources.led_spento
             End If
-            If t7 Then
+            If attivo8 Then
                 If regs(0) And &H1000 Then
                     PictureBoxGuastoCanale8.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -632,7 +632,7 @@ Partial Public Class Procedura_guidata
                 PictureBoxGuastoCanale8.BackgroundImage = My.Resources.led_spento
             End If
 
-            If t Then
+            If attivo1 Then
                 If regs(0) And &H800 Then
                     PictureBoxGuastoSensore1.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -642,7 +642,7 @@ Partial Public Class Procedura_guidata
                 PictureBoxGuastoSensore1.BackgroundImage = My.Resources.led_spento
             End If
 
-            If t1 Then
+            If attivo2 Then
                 If regs(0) And &H400 Then
                     PictureBoxGuastoSensore2.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -652,7 +652,7 @@ Partial Public Class Procedura_guidata
                 PictureBoxGuastoSensore2.BackgroundImage = My.Resources.led_spento
             End If
 
-            If t2 Then
+            If attivo3 Then
                 If regs(0) And &H200 Then
                     PictureBoxGuastoSensore3.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -662,7 +662,7 @@ Partial Public Class Procedura_guidata
                 PictureBoxGuastoSensore3.BackgroundImage = My.Resources.led_spento
             End If
 
-            If t3 Then
+            If attivo4 Then
                 If regs(0) And &H100 Then
                     PictureBoxGuastoSensore4.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -672,7 +672,7 @@ Partial Public Class Procedura_guidata
                 PictureBoxGuastoSensore4.BackgroundImage = My.Resources.led_spento
             End If
 
-            If t4 Then
+            If attivo5 Then
                 If regs(0) And &H80 Then
                     PictureBoxGuastoSensore5.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -682,7 +682,7 @@ Partial Public Class Procedura_guidata
                 PictureBoxGuastoSensore5.BackgroundImage = My.Resources.led_spento
             End If
 
-            If t5 Then
+            If attivo6 Then
                 If regs(0) And &H40 Then
                     PictureBoxGuastoSensore6.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -692,7 +692,7 @@ Partial Public Class Procedura_guidata
                 PictureBoxGuastoSensore6.BackgroundImage = My.Resources.led_spento
             End If
 
-            If t6 Then
+            If attivo7 Then
                 If regs(0) And &H20 Then
                     PictureBoxGuastoSensore7.BackgroundImage = My.Resources.led_acceso
                 Else
@@ -702,7 +702,7 @@ Partial Public Class Procedura_guidata
                 PictureBoxGuastoSensore7.BackgroundImage = My.Resources.led_spento
             End If
 
-            If t7 Then
+            If attivo8 Then
                 If regs(0) And &H10 Then
                     PictureBoxGuastoSensore8.BackgroundImage = My.Resources.led_acceso
                 Else

@@ -450,19 +450,19 @@ Partial Public Class Procedura_guidata
             ra_newAddr = False
 
             Dim count As Integer = 0
-            Dim helpstart As String
-            Dim helpend As String
-            Dim help As String
+            Dim addrstart As String
+            Dim addrend As String
+            Dim entry As String
             For i As Integer = 0 To ra_values.Length - 1
-                help = ra_values(i)
+                entry = ra_values(i)
                 'elimino baud e parity
-                help = help.Substring(help.IndexOf(",") + 1)
-                help = help.Substring(help.IndexOf(",") + 1)
+                entry = entry.Substring(entry.IndexOf(",") + 1)
+                entry = entry.Substring(entry.IndexOf(",") + 1)
 
                 ' The "start-end" range is inclusive: "1-247" counts 247 addresses.
-                helpstart = help.Substring(0, help.IndexOf("-"))
-                helpend = help.Substring(help.IndexOf("-") + 1)
-                count += CInt(helpend) - CInt(helpstart) + 1
+                addrstart = entry.Substring(0, entry.IndexOf("-"))
+                addrend = entry.Substring(entry.IndexOf("-") + 1)
+                count += CInt(addrend) - CInt(addrstart) + 1
             Next
             ' Every entry is tried on every port, so the total probe count is ports times
             ' addresses. This total drives the progress bar.
@@ -705,24 +705,24 @@ Partial Public Class Procedura_guidata
 
         ' Each ra_values entry reads "baudIndex,parity,start-end". The first field is an index
         ' into cmbModbusBaud, not a baud rate.
-        Dim help As String = ra_values(ra_index)
+        Dim entry As String = ra_values(ra_index)
 
-        Dim baudstring As String = help.Substring(0, help.IndexOf(","))
+        Dim baudstring As String = entry.Substring(0, entry.IndexOf(","))
         Dim baud As Integer = Integer.Parse(baudstring)
-        help = help.Substring(help.IndexOf(",") + 1)
+        entry = entry.Substring(entry.IndexOf(",") + 1)
         baudstring = cmbModbusBaud.Items(Integer.Parse(baudstring))
         baudstring = baudstring.Substring(0, baudstring.IndexOf(" "))
 
-        Dim parstring As String = help.Substring(0, help.IndexOf(","))
-        help = help.Substring(help.IndexOf(",") + 1)
+        Dim parstring As String = entry.Substring(0, entry.IndexOf(","))
+        entry = entry.Substring(entry.IndexOf(",") + 1)
 
-        Dim helpstart As String = help.Substring(0, help.IndexOf("-"))
-        Dim helpend As String = help.Substring(help.IndexOf("-") + 1)
+        Dim addrstart As String = entry.Substring(0, entry.IndexOf("-"))
+        Dim addrend As String = entry.Substring(entry.IndexOf("-") + 1)
         ' A new entry's address range is loaded only once. ra_newAddr is cleared again when that
         ' range is used up.
         If (ra_newAddr = False) Then
-            ra_addr = helpstart
-            ra_addr_max = helpend
+            ra_addr = addrstart
+            ra_addr_max = addrend
             ra_newAddr = True
         End If
 
