@@ -94,10 +94,7 @@ Partial Public Class Procedura_guidata
 #Region "Costruttore e Init"
     Sub New()
 
-        Dim tmp As String
-
-        tmp = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
-        inifile = Path.Combine(tmp, "Dratefen")
+        inifile = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "Dratefen")
         inifile = Path.Combine(inifile, "EasyZ8TC")
         inifile = Path.Combine(inifile, "Easy_Z_8TC.ini")
 

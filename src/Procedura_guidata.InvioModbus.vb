@@ -123,8 +123,6 @@ Partial Public Class Procedura_guidata
             mRtu.Address = numModbusAddr.Value
             mRtu.Timeout = 1000
             Dim d() As Integer, reply() As Byte
-            d = {}
-            reply = {}
             'write new address and parità's bit
             d = New Integer() {NumericUpDownModbusNewAddr.Value * 256}
             If ComboBoxNewParity.SelectedIndex > 0 Then

@@ -42,9 +42,7 @@ Partial Public Class Procedura_guidata
             mRtu.Timeout = 300
 
             Dim ret As Integer
-            ' Each ReDim is replaced by the array that the following read returns, so the size it
-            ' gives has no effect.
-            Dim regs(-1) As Integer
+            Dim regs() As Integer
             'leggo i dati
             'read config di com
             pBar2.Value = 10
@@ -54,7 +52,6 @@ Partial Public Class Procedura_guidata
             ret = 0
 
             'Strumento
-            ReDim regs(2)
             regs = mRtu.Read_Holding_Registers(51, 2)
             ' An empty array means the read failed. The port is closed and the error is shown
             ' without an exception.
@@ -73,7 +70,6 @@ Partial Public Class Procedura_guidata
             pBar2.Value = 30
 
             'Canale1
-            ReDim regs(1)
             regs = mRtu.Read_Holding_Registers(53, 1)
             If regs.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -121,7 +117,6 @@ Partial Public Class Procedura_guidata
             pBar2.Value = 40
 
             'Canale 3
-            ReDim regs(1)
             regs = mRtu.Read_Holding_Registers(54, 1)
             If regs.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -159,7 +154,6 @@ Partial Public Class Procedura_guidata
             pBar2.Value = 50
 
             'Canale 5
-            ReDim regs(1)
             regs = mRtu.Read_Holding_Registers(55, 1)
             If regs.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -197,7 +191,6 @@ Partial Public Class Procedura_guidata
             pBar2.Value = 60
 
             'Canale 7
-            ReDim regs(1)
             regs = mRtu.Read_Holding_Registers(56, 1)
             If regs.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -235,7 +228,6 @@ Partial Public Class Procedura_guidata
             'Tipo di dato Misura
             pBar2.Value = 90
 
-            ReDim regs(1)
             regs = mRtu.Read_Holding_Registers(57, 1)
             If regs.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -290,7 +282,6 @@ Partial Public Class Procedura_guidata
             End If
 
             pBar2.Value = 90
-            ReDim regs(8)
             ' Registers 58 to 65 hold the forced value of channels 1 to 8, in order.
             regs = mRtu.Read_Holding_Registers(58, 8)
             If regs.Length = 0 Then
@@ -458,9 +449,8 @@ Partial Public Class Procedura_guidata
             Dim attivo5 As Integer, attivo6 As Integer
             Dim attivo7 As Integer, attivo8 As Integer
 
-            Dim regs(-1) As Integer
+            Dim regs() As Integer
             pBarReading.Value = 0
-            ReDim regs(4)
 
             regs = mRtu.Read_Holding_Registers(53, 4)
             ' Bit 15 of each pair register enables the odd channel and bit 14 the even one. These
@@ -550,7 +540,6 @@ Partial Public Class Procedura_guidata
                 gboxTestConf8.Enabled = False
             End If
 
-            ReDim regs(1)
             ' In register 1, bits 15 to 12 are the channel faults, one bit per channel pair: 1-2
             ' use bit 15, 3-4 bit 14, 5-6 bit 13 and 7-8 bit 12. Bits 11 down to 4 are the sensor
             ' faults of channels 1 to 8. A disabled channel always shows its LEDs off, whatever
@@ -714,18 +703,15 @@ Partial Public Class Procedura_guidata
 
             pBarReading.Value = 33
 
-            ReDim regs(4)
             ' The pair registers are read again so that bit 13 can choose the unit of each pair.
             ' When it is set, values show in mV; when clear, in °C.
             Dim regtypes() As Integer = mRtu.Read_Holding_Registers(53, 4)
             'leggo tipo di misura
-            ReDim regs(1)
             regs = mRtu.Read_Holding_Registers(57, 1)
             Dim val As Integer = regs(0)
 
             Dim misurato As String
             'leggo i dati
-            ReDim regs(16)
             ' Registers 10 to 25 hold two words per channel, so channel n starts at index 2(n-1).
             regs = mRtu.Read_Holding_Registers(10, 16)
             ' When bit 15 of register 57 is set, the two 16-bit words of each channel's value are
@@ -830,7 +816,6 @@ Partial Public Class Procedura_guidata
             pBarReading.Value = 66
 
             'leggo giunto freddo
-            ReDim regs(4)
             ' Registers 27 to 30 hold one cold-junction value per channel pair. Both channels of a
             ' pair show the same text.
             regs = mRtu.Read_Holding_Registers(27, 4)

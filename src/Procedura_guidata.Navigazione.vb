@@ -408,8 +408,7 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Function ricercaOffline() As Boolean
-        Dim coms As String() = New String() {}
-        coms = mCom.Get_Serial()
+        Dim coms As String() = mCom.Get_Serial()
         Array.Sort(coms)
         Array.Reverse(coms)
         If (coms.Length > 0) Then
@@ -510,8 +509,7 @@ Partial Public Class Procedura_guidata
             mRtu.nRetry = 1
             mRtu.Timeout = 300
             mRtu.Address = addr
-            Dim reply As Integer() = New Integer() {}
-            reply = mRtu.Read_Holding_Registers(0, 1)
+            Dim reply As Integer() = mRtu.Read_Holding_Registers(0, 1)
             If (reply.Length = 1 AndAlso reply(0) \ 256 = 24) Then
                 Return True
             Else
@@ -548,8 +546,7 @@ Partial Public Class Procedura_guidata
             mRtu.nRetry = 3
             mRtu.Timeout = 800
             mRtu.Address = addr
-            Dim reply As Integer() = New Integer() {}
-            reply = mRtu.Read_Holding_Registers(0, 1)
+            Dim reply As Integer() = mRtu.Read_Holding_Registers(0, 1)
             If (reply.Length = 1) Then
                 ' The low byte is the firmware release and the high byte the device type: 0x180A
                 ' (6154) gives fw 10 and type 24. fw is set even when the type does not match.
