@@ -1,4 +1,4 @@
-' The configuration jobs: default.z8tc, the channel pages' rules, and .z8tc files.
+' The configuration: default.z8tc, the channel pages' rules, and .z8tc files.
 Public Class ConfigurationTests
 
     ''' <summary>The values of every control a configuration holds.</summary>

@@ -1,4 +1,4 @@
-' The menu jobs: language, help, update check, exit, EasySetupInit.
+' The menu: language, help, update check, exit, EasySetupInit.
 Imports Controlli
 
 Public Class MenuTests

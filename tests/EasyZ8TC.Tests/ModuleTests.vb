@@ -1,4 +1,4 @@
-' The module jobs, through the wizard, clsModbus and clsSeriale against the stand-in module.
+' The module, through the wizard, clsModbus and clsSeriale against the stand-in module.
 Public Class ModuleTests
 
     ''' <summary>Connects by hand on the connection page, as a user would.</summary>
